@@ -25,8 +25,9 @@ Public Class z0database
         Dim lvcol_sql As List(Of String) = readSectionLines(vpstr_class & ".sql", vpstr_key)
         If lvcol_sql Is Nothing Then Throw New ArgumentException("no query " & vpstr_key & " in " & vpstr_class & ".sql")
         If lvcon_db Is Nothing Then
-            lvcon_db = New NpgsqlConnection(readValue("z0database.ini", "database", "connection"))
-            lvcon_db.Open()
+            Dim lvcon_new As New NpgsqlConnection(readValue("z0database.ini", "database", "connection"))
+            lvcon_new.Open()
+            lvcon_db = lvcon_new
         End If
         Dim lvstr_items() As String = (vpstr_params & "").Split(vbNullChar)
         Dim lvcmd_sql As New NpgsqlCommand("", lvcon_db)
