@@ -208,9 +208,10 @@ Friend Class NSPR0070Action
             ' Monthly and yearly modes derive the to-period from the from-period before the input
             ' check, so the check sees the derived fields. Daily mode leaves them as entered.
             Dim rpstr_month_sum, rpstr_month_to, rpstr_year_to As String
-            If .getPropBoolean("opt_monthly") Then
-                ' A non-numeric txt_monthfr makes CDbl throw before any check runs. For months 1
-                ' to 12 the sum is 13 to 24, so the Else branch applies.
+            If Not IsNumeric(.getPropString("txt_yearfr")) OrElse Not IsNumeric(.getPropString("txt_monthfr")) Then
+                ' A from-period that is not a number derives nothing; the input check reports it.
+            ElseIf .getPropBoolean("opt_monthly") Then
+                ' For months 1 to 12 the sum is 13 to 24, so the Else branch applies.
                 rpstr_month_sum = CStr(CDbl(.getPropString("txt_monthfr")) + 12)
                 If CDbl(rpstr_month_sum) < 12 Then
                     Call .setPropString("txt_monthto", rpstr_month_sum)

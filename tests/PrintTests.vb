@@ -60,7 +60,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub CheckStopsAnEmptyYearOrAMonthOf13AndTheFormStaysUsable()
+    Public Sub CheckStopsAnEmptyYearOrABadMonthInEachModeAndTheFormStaysUsable()
         Dim log As String = emptyReportLog()
         runUi(Sub()
                   Dim form As NSPR0070MainForm = openForm()
@@ -69,7 +69,13 @@ Public Class PrintTests
                   form.txt_monthto.Text = "06"
                   Assert.Equal({"開始年を入力してください。"}, click(form.cmd_print, DialogResult.OK))
                   Assert.Same(form.txt_yearfr, form.ActiveControl)
+                  form.opt_monthly.Checked = True
+                  Assert.Equal({"開始年を入力してください。"}, click(form.cmd_print, DialogResult.OK))
+                  form.opt_yearly.Checked = True
                   form.txt_yearfr.Text = "2024"
+                  form.txt_monthfr.Text = "ab"
+                  Assert.Equal({"開始月は数字で入力してください。"}, click(form.cmd_preview, DialogResult.OK))
+                  form.opt_dayly.Checked = True
                   form.txt_monthfr.Text = "13"
                   Assert.Equal({"開始月は1から12で入力してください。"}, click(form.cmd_print, DialogResult.OK))
                   form.txt_monthfr.Text = "04"
