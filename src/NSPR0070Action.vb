@@ -207,7 +207,7 @@ Friend Class NSPR0070Action
 
             ' Monthly and yearly modes derive the to-period from the from-period before the input
             ' check, so the check sees the derived fields. Daily mode leaves them as entered.
-            Dim rpstr_month_sum, rpstr_month_to, rpstr_year_to As String
+            Dim rpstr_month_sum, rpstr_year_to As String
             If Not IsNumeric(.getPropString("txt_yearfr")) OrElse Not IsNumeric(.getPropString("txt_monthfr")) Then
                 ' A from-period that is not a number derives nothing; the input check reports it.
             ElseIf .getPropBoolean("opt_monthly") Then

@@ -68,7 +68,5 @@ Friend Class NSPR0070MainForm
         Dim rect As Rectangle = sender.ClientRectangle
         ControlPaint.DrawBorder3D(e.Graphics, rect, Border3DStyle.Flat, Border3DSide.Middle)
 
-        rect = Nothing
-
     End Sub
 End Class
